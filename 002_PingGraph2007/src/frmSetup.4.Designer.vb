@@ -1,0 +1,4 @@
+Partial Class frmSetup
+    Inherits System.Windows.Forms.Form
+
+End Class
