@@ -789,8 +789,8 @@ Partial Public Class frmMain
     Dim intPingMS19 As Long  'result of thread 19
     Dim strServer19 As String '$Server19 of thread 19
     ''' <summary>
-    ''' Same loop as Thread8PingIt, for server 19, the highest index any thread uses. It uses the
-    ''' Server19Type, RndS19 and LogS19 settings, and touches only index 19 of the shared arrays.
+    ''' Same loop as Thread8PingIt, for server 19. It uses the Server19Type, RndS19 and LogS19
+    ''' settings, and touches only index 19 of the shared arrays.
     ''' </summary>
     Private Sub Thread19PingIt() 'Thread to ping servers 19:
         Dim intLocalPingMS As Integer
@@ -843,6 +843,72 @@ Partial Public Class frmMain
                     End If
                 End If
                 intPingMS19 = intLocalPingMS
+            End Try
+        End While
+    End Sub
+
+#End Region
+#Region "Server 20"
+    ''' <summary>
+    ''' Latest result for server 20, with the same codes as intPingMS8.
+    ''' </summary>
+    Dim intPingMS20 As Long  'result of thread 20
+    Dim strServer20 As String '$Server20 of thread 20
+    ''' <summary>
+    ''' Same loop as Thread8PingIt, for server 20. It uses the Server20Type, RndS20 and LogS20
+    ''' settings, and touches only index 20 of the shared arrays.
+    ''' </summary>
+    Private Sub Thread20PingIt() 'Thread to ping servers 20:
+        Dim intLocalPingMS As Integer
+        Dim blnRnd As Boolean = My.Settings.RndS20
+        Dim intLocalSpikeStatus As Integer
+        'This is the sub that will execute when the ping thread is value. It needs to be in a loop.
+        While True
+            'Get a copy of the variables being used by the thread tested by the main thread.
+            'That way, these values won't change during the test.
+            Dim strServer As String = strServer20
+            intLocalSpikeStatus = intPingMS20
+
+            Try 'Call the Ping/Port Checking Subs for All these Servers :
+                Select Case My.Settings.Server20Type
+                    Case "HTTP"
+                        intLocalPingMS = checkURL(strServer, blnRnd, 20)
+                    Case "ICMP"
+                        intLocalPingMS = pingServer(strServer, blnRnd)
+                    Case "AGENT"
+                        intLocalPingMS = arrAgentData(20)
+                    Case Else
+                        intLocalPingMS = -3
+                End Select
+
+                'Wait an interval of time between checks
+                Sleep(My.Settings.TestInterval)
+            Catch ex As Exception
+                intLocalPingMS = -2
+            Finally
+                'Log to disk if required
+                If intLocalPingMS = -1 Then
+                    intLocalSpikeStatus = -1
+                ElseIf intLocalPingMS > -1 Then
+                    intLocalSpikeStatus = 1
+                Else : intLocalSpikeStatus = 0
+                End If
+                If My.Settings.SaveLog = True And My.Settings.LogS20 = True Then
+                    If My.Settings.LogSpikes = True Then
+                        If arrLastStatus(20) <> intLocalSpikeStatus Then AddToLog(strServer, intLocalPingMS)
+                        arrLastStatus(20) = intLocalSpikeStatus
+                    ElseIf intLocalSpikeStatus = -1 Then
+                        'A failure is only logged once the number of failed pings exceeds LogFailedTimes.
+                        If arrFailedTimes(20) > My.Settings.LogFailedTimes Then
+                            If arrLastStatus(20) <> intLocalSpikeStatus Then AddToLog(strServer, intLocalPingMS)
+                            arrLastStatus(20) = intLocalSpikeStatus
+                        End If
+                    Else
+                        If arrLastStatus(20) <> intLocalSpikeStatus Then AddToLog(strServer, intLocalPingMS)
+                        arrLastStatus(20) = intLocalSpikeStatus
+                    End If
+                End If
+                intPingMS20 = intLocalPingMS
             End Try
         End While
     End Sub

@@ -428,4 +428,193 @@ Partial Public Class frmMain
         LoadAgentData()
     End Sub
 
+    ''' <summary>
+    ''' The running check threads, one a slot, kept so that StopThreads can end them.
+    ''' </summary>
+    Dim arrThreads As New Collections.Generic.List(Of Threading.Thread)
+
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Index 0 to 20: the slots use 1 to 20, and LoadAgentData also fills index 0.
+        ReDim arrFailedTimes(20), arrLastStatus(20), arrAgentData(20)
+        arrLogLines = New Collections.Generic.List(Of String)
+        LoadSettings()
+        LoadAgentData()
+        RunThreads()
+        Timer1.Start()
+        Timer2.Start()
+        Timer3.Start()
+        If My.Settings.StartMax Then Me.WindowState = FormWindowState.Maximized
+    End Sub
+
+    ''' <summary>
+    ''' Applies the settings to the window: the hosts (from the sensor file when it exists), the
+    ''' ping options, the timer intervals, and the colours and fonts.
+    ''' </summary>
+    Public Sub LoadSettings()
+        strSource = "Settings File"
+        LoadServerData()
+        strServer1 = My.Settings.Server1
+        strServer2 = My.Settings.Server2
+        strServer3 = My.Settings.Server3
+        strServer4 = My.Settings.Server4
+        strServer5 = My.Settings.Server5
+        strServer6 = My.Settings.Server6
+        strServer7 = My.Settings.Server7
+        strServer8 = My.Settings.Server8
+        strServer9 = My.Settings.Server9
+        strServer10 = My.Settings.Server10
+        strServer11 = My.Settings.Server11
+        strServer12 = My.Settings.Server12
+        strServer13 = My.Settings.Server13
+        strServer14 = My.Settings.Server14
+        strServer15 = My.Settings.Server15
+        strServer16 = My.Settings.Server16
+        strServer17 = My.Settings.Server17
+        strServer18 = My.Settings.Server18
+        strServer19 = My.Settings.Server19
+        strServer20 = My.Settings.Server20
+        UpdateLabels()
+
+        bytBuffer = New Byte(31) {}
+        POptions = New PingOptions(My.Settings.TTL, My.Settings.NoFragment)
+        Timer1.Interval = My.Settings.TestInterval
+        Timer2.Interval = My.Settings.RefreshInterval
+        Timer3.Interval = My.Settings.AgentInterval
+
+        Me.BackColor = My.Settings.BackColor
+        For X As Integer = 1 To 20
+            Me.Controls("PictureBox" & X).BackColor = My.Settings.GraphBColor
+            Me.Controls("Label" & (X + 20)).ForeColor = My.Settings.ULabelsColor
+            Me.Controls("Label" & X).ForeColor = My.Settings.LLabelsColor
+            Me.Controls("Label" & X).Font = New Font(My.Settings.LLFont, My.Settings.LabelsFontSize)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Starts one background thread on each of Thread1PingIt to Thread20PingIt.
+    ''' </summary>
+    Public Sub RunThreads()
+        Dim arrStarts() As Threading.ThreadStart = {AddressOf Thread1PingIt, AddressOf Thread2PingIt, AddressOf Thread3PingIt, AddressOf Thread4PingIt, AddressOf Thread5PingIt, _
+            AddressOf Thread6PingIt, AddressOf Thread7PingIt, AddressOf Thread8PingIt, AddressOf Thread9PingIt, AddressOf Thread10PingIt, _
+            AddressOf Thread11PingIt, AddressOf Thread12PingIt, AddressOf Thread13PingIt, AddressOf Thread14PingIt, AddressOf Thread15PingIt, _
+            AddressOf Thread16PingIt, AddressOf Thread17PingIt, AddressOf Thread18PingIt, AddressOf Thread19PingIt, AddressOf Thread20PingIt}
+        For Each tsStart As Threading.ThreadStart In arrStarts
+            Dim thPing As New Threading.Thread(tsStart)
+            thPing.IsBackground = True
+            thPing.Start()
+            arrThreads.Add(thPing)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Ends every check thread, so that RunThreads can start them again with new settings.
+    ''' </summary>
+    Public Sub StopThreads()
+        For Each thPing As Threading.Thread In arrThreads
+            thPing.Abort()
+        Next
+        arrThreads.Clear()
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        LoadSettings()
+    End Sub
+
+    ''' <summary>
+    ''' The display tick: counts timeouts, moves each graph on by one bar, shows each value, then
+    ''' flushes the buffered log lines.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Dim arrPingMS() As Long = {0, intPingMS1, intPingMS2, intPingMS3, intPingMS4, intPingMS5, intPingMS6, intPingMS7, _
+            intPingMS8, intPingMS9, intPingMS10, intPingMS11, intPingMS12, intPingMS13, intPingMS14, _
+            intPingMS15, intPingMS16, intPingMS17, intPingMS18, intPingMS19, intPingMS20}
+        For X As Integer = 1 To 20
+            If arrPingMS(X) = -1 Then
+                arrFailedTimes(X) += 1
+            Else
+                arrFailedTimes(X) = 0
+            End If
+            DrawGraph(Me.Controls("PictureBox" & X), arrPingMS(X))
+            With Me.Controls("Label" & X)
+                If arrPingMS(X) >= 0 Then
+                    .Text = arrPingMS(X) & " ms"
+                    .ForeColor = My.Settings.LLabelsColor
+                ElseIf arrPingMS(X) = -1 Then
+                    .Text = My.Settings.TimeoutText
+                    .ForeColor = My.Settings.TimeoutColor
+                Else
+                    .Text = My.Settings.ErrorText
+                    .ForeColor = My.Settings.ErrorColor
+                End If
+            End With
+        Next
+        If arrLogLines.Count > 0 Then WriteLog()
+    End Sub
+
+    ''' <summary>
+    ''' Moves the graph left by LineWidth px and draws the new result at its right edge: a bar from
+    ''' the bottom, full height at 1000 ms, or a full bar in TimeoutColor for a timeout. Any other
+    ''' negative result draws no bar.
+    ''' </summary>
+    Private Sub DrawGraph(ByVal picGraph As PictureBox, ByVal lngPingMS As Long)
+        Dim intWidth As Integer = My.Settings.LineWidth
+        Dim bmpGraph As New Bitmap(Math.Max(picGraph.ClientSize.Width, 1), Math.Max(picGraph.ClientSize.Height, 1))
+        Dim bmpOld As Image = picGraph.Image
+        Dim intHeight As Integer = 0
+        Dim colBar As Color = My.Settings.TimeoutColor
+        Using grGraph As Graphics = Graphics.FromImage(bmpGraph)
+            grGraph.Clear(My.Settings.GraphBColor)
+            If bmpOld IsNot Nothing Then grGraph.DrawImageUnscaled(bmpOld, -intWidth, 0)
+            If lngPingMS = -1 Then
+                intHeight = bmpGraph.Height
+            ElseIf lngPingMS >= 0 Then
+                intHeight = Math.Max(1, Math.Min(lngPingMS, 1000) * bmpGraph.Height \ 1000)
+                colBar = LineColor(lngPingMS)
+            End If
+            If intHeight > 0 Then
+                Using brBar As New SolidBrush(colBar)
+                    grGraph.FillRectangle(brBar, bmpGraph.Width - intWidth, bmpGraph.Height - intHeight, intWidth, intHeight)
+                End Using
+            End If
+        End Using
+        picGraph.Image = bmpGraph
+        If bmpOld IsNot Nothing Then bmpOld.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The bar colour for a time, by the ranges of the Properties dialog's GUI tab.
+    ''' </summary>
+    Private Function LineColor(ByVal lngPingMS As Long) As Color
+        Select Case lngPingMS
+            Case Is <= 10
+                Return My.Settings.Line1Col
+            Case Is <= 120
+                Return My.Settings.Line2Col
+            Case Is <= 250
+                Return My.Settings.Line3Col
+            Case Is <= 700
+                Return My.Settings.Line4Col
+            Case Else
+                Return My.Settings.Line5Col
+        End Select
+    End Function
+
+    Private Sub Properties_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, PropertiesToolStripMenuItem.Click
+        Using dlgSetup As New frmSetup
+            dlgSetup.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub Maximize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, MaximizeToolStripMenuItem.Click
+        If Me.WindowState = FormWindowState.Maximized Then
+            Me.WindowState = FormWindowState.Normal
+        Else
+            Me.WindowState = FormWindowState.Maximized
+        End If
+    End Sub
+
+    Private Sub Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, CloseToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
 End Class
