@@ -671,7 +671,7 @@ Partial Public Class frmMain
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 60
         Me.Button1.Text = "Properties"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button1.BackColor = System.Drawing.SystemColors.Control
         '
         'Button2
         '
@@ -680,7 +680,7 @@ Partial Public Class frmMain
         Me.Button2.Size = New System.Drawing.Size(75, 23)
         Me.Button2.TabIndex = 61
         Me.Button2.Text = "Maximize"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Button2.BackColor = System.Drawing.SystemColors.Control
         '
         'Button3
         '
@@ -689,7 +689,7 @@ Partial Public Class frmMain
         Me.Button3.Size = New System.Drawing.Size(75, 23)
         Me.Button3.TabIndex = 62
         Me.Button3.Text = "Close"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.Button3.BackColor = System.Drawing.SystemColors.Control
         '
         'lblInf1
         '

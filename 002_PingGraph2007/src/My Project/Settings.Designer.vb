@@ -104,7 +104,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("Servers.txt")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("Sensors.txt")> _
         Public Property InputFile() As String
             Get
                 Return CType(Me("InputFile"), String)
