@@ -72,6 +72,20 @@ Public Class AgentTests
     End Sub
 
     <Fact>
+    Public Sub DefaultsResetsTheSavedSettings()
+        Settings.TTL = 9
+        Settings.Save()
+        Dim dlgSetup As New frmSetup
+        dlgSetup.Show()
+        WhileModal(Sub() dlgSetup.btnDefault.PerformClick(), Sub(frmBox) Answer(frmBox, "Yes"))
+
+        Assert.Equal("64", dlgSetup.txtPingTTL.Text)
+        Settings.Reload()
+        Assert.Equal(64, Settings.TTL)
+        dlgSetup.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub ANonNumericIntervalShowsTheMessageAndKeepsTheDialogOpen()
         Dim dlgSetup As New frmSetup
         dlgSetup.Show()

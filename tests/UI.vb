@@ -51,6 +51,13 @@ Module UI
         Return seen
     End Function
 
+    ''' <summary>
+    ''' Answers a message box by clicking its button with the given caption.
+    ''' </summary>
+    Sub Answer(ByVal frmBox As Form, ByVal strCaption As String)
+        frmBox.Controls.OfType(Of Button)().First(Function(btnAnswer) btnAnswer.Text.Replace("&", "") = strCaption).PerformClick()
+    End Sub
+
     Function PrivateField(ByVal objForm As Object, ByVal strName As String) As Object
         Return objForm.GetType().GetField(strName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(objForm)
     End Function
