@@ -39,6 +39,9 @@ Public Class AgentTests
                                 arrLines = File.ReadAllLines(Settings.AgentFile)
                                 Return arrLines.Length = 20 AndAlso arrLines(2) = "-2"
                             End Function), "agent file: " & Join(arrLines, "|"))
+        ' Every slot starts at 0, so the file is read again once the checks have surely run.
+        WaitFor(Function() False, 700)
+        arrLines = File.ReadAllLines(Settings.AgentFile)
         Assert.True(CInt(arrLines(0)) >= 0, "ICMP localhost: " & arrLines(0))
         Assert.True(CInt(arrLines(1)) >= 0, "HTTP page: " & arrLines(1))
         Assert.Equal("Settings File", frmAgent.strSource)

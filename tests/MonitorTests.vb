@@ -87,6 +87,8 @@ Public Class MonitorTests
 
         Assert.True(WaitFor(Function() frmMonitor.Label2.Text = "150 ms" AndAlso frmMonitor.Label3.Text = "77 ms"), _
                     frmMonitor.Label2.Text & "|" & frmMonitor.Label3.Text)
+        ' Every slot starts at 0 ms, so the ICMP slot is read once its check has surely run.
+        WaitFor(Function() False, 600)
         Assert.Matches("^\d+ ms$", frmMonitor.Label1.Text)
         Assert.Equal("Settings File", frmMonitor.strSource)
     End Sub
