@@ -32,6 +32,9 @@ Public Class AgentTests
         Settings.Server3Type = "HTTP"
         Settings.TestInterval = 200
         Settings.AgentWriteInterval = 300
+        ' The window's worker reports back through the context of a program's message loop, not
+        ' through the one xunit gives the test.
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         frmAgent.Show()
 
         Dim arrLines() As String = Nothing

@@ -41,7 +41,7 @@ Public Class MonitorTests
         Settings.Label1 = "First host"
         Dim appMonitor As New PingGraph2007.My.MyApplication
         Dim intPanels As Integer
-        Dim strUpper, strLower As String
+        Dim strUpper As String = "", strLower As String = ""
         Dim tmrLook As New Timer With {.Interval = 1000}
         AddHandler tmrLook.Tick, Sub()
                                      tmrLook.Stop()
