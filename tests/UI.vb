@@ -29,7 +29,7 @@ Module UI
 
     ''' <summary>
     ''' Runs an action that opens modal windows (dialogs, message boxes) and hands each of them to
-    ''' onModal, from a timer that ticks inside their own message loop. Returns their titles.
+    ''' onModal, from a timer that ticks inside their own message loop. Returns those windows.
     ''' </summary>
     Function WhileModal(ByVal action As Action, ByVal onModal As Action(Of Form)) As List(Of Form)
         Dim seen As New List(Of Form)
