@@ -87,6 +87,9 @@ Partial Public Class frmMain
 
         Dim ping As New Ping
         Dim reply As PingReply
+        ' The result holder is local, since the check threads run this at once. Being a Short, it
+        ' holds at most 32767.
+        Dim lngRetValue As Short
 
         Try
 
@@ -103,7 +106,7 @@ Partial Public Class frmMain
 
 
                         If RandomIt Then 'Randomvariation 
-                            ' RoundtripTime is a Long and is narrowed into the Short field. A
+                            ' RoundtripTime is a Long and is narrowed into the Short holder. A
                             ' value above 32767 throws and is returned as -2.
                             lngRetValue = reply.RoundtripTime + My.Settings.RandomVariation * CSng(Rnd())
                         Else
@@ -127,7 +130,7 @@ Partial Public Class frmMain
             Debug.Print(ex.Message)
 
         Finally
-            ping = Nothing
+            ping.Dispose()
             reply = Nothing
 
 
@@ -159,11 +162,6 @@ Partial Public Class frmMain
     ''' </summary>
     Dim bytBuffer As Byte()
     Dim POptions As PingOptions
-    ''' <summary>
-    ''' Result holder for pingServer. Being a Short, it holds at most 32767.
-    ''' </summary>
-    Dim lngRetValue As Short
-
     ''' <summary>
     ''' Turns a ping status into display text. Values not listed return "Unspecified".
     ''' </summary>
