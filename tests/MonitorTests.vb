@@ -83,6 +83,10 @@ Public Class MonitorTests
         SetPage(2, "150")
         Settings.Server3Type = "AGENT"
         File.WriteAllLines(Settings.AgentFile, {"1", "2", "77"})
+        ' A poll while the agent holds the file leaves it to the next poll.
+        Using objAgentWrite As New FileStream(Settings.AgentFile, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            frmMonitor.LoadAgentData()
+        End Using
         frmMonitor.Show()
 
         Assert.True(WaitFor(Function() frmMonitor.Label2.Text = "150 ms" AndAlso frmMonitor.Label3.Text = "77 ms"), _
@@ -105,6 +109,10 @@ Public Class MonitorTests
         Dim lstShown As List(Of Form) = WhileModal(Sub() frmMonitor.LoadSettings(), Sub(frmBox) frmBox.Close())
         Assert.Equal(1, lstShown.Count)
         Assert.Equal("Settings File", frmMonitor.strSource)
+        ' The file is closed again, so the user can mend it as the message asks.
+        File.WriteAllLines(Settings.InputFile, {"localhost,Mended,icmp"})
+        frmMonitor.LoadSettings()
+        Assert.Equal("Mended", frmMonitor.Label21.Text)
     End Sub
 
     <Fact>

@@ -132,7 +132,7 @@ Partial Public Class frmMain
         Dim intLines As Integer
         Dim strLine As String
         Dim strSourcePath As String
-        Dim objFRS As IO.StreamReader
+        Dim objFRS As IO.StreamReader = Nothing
         Dim arrItems() As String
         Try
             ' A bare file name, with no directory part, is resolved against the executable's
@@ -297,6 +297,8 @@ Partial Public Class frmMain
                 UpdateLabels()
             End If
         Catch ex As Exception
+            ' Closed first, so the user can edit the file that the message names.
+            If objFRS IsNot Nothing Then objFRS.Close()
             MsgBox("Exception:  " & ex.Message & vbCrLf & "Problem detected with your input file: " & My.Settings.InputFile & _
             "   " & vbCrLf & "Please edit or delete this file.", MsgBoxStyle.Exclamation)
         End Try
@@ -345,11 +347,14 @@ Partial Public Class frmMain
             End If
             ' AppendText creates the file if it does not exist and adds to the end if it does.
             objSSW = File.AppendText(strSourcePath)
-            For Each strLine As String In arrLogLines
-                objSSW.WriteLine(strLine)
-            Next
-            objSSW.Flush()
-            objSSW.Close()
+            ' Using closes the file after a failed write too.
+            Using objSSW
+                For Each strLine As String In arrLogLines
+                    objSSW.WriteLine(strLine)
+                Next
+                objSSW.Flush()
+                objSSW.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation) 'File write error"
         Finally
@@ -380,7 +385,14 @@ Partial Public Class frmMain
             ' The file is re-read only when its write time is newer than the last one seen. The
             ' field starts at DateTime.MinValue, so the first poll always reads an existing file.
             If agentFileData.LastWriteTime > dtLastAgentWrite Then
-                Dim objFRS As IO.StreamReader = New StreamReader(strAgentFile)
+                Dim objFRS As IO.StreamReader
+                Try
+                    objFRS = New StreamReader(strAgentFile)
+                Catch ex As IOException
+                    ' The agent is writing the file. Its write time is not kept, so the next poll
+                    ' reads it.
+                    Exit Sub
+                End Try
                 Dim strIn As String = ""
                 Do
                     X = X + 1
