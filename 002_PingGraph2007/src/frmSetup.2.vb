@@ -352,6 +352,7 @@ Partial Public Class frmSetup
         Catch ex As Exception
             MsgBox("Error: " & ex.Message & " has occured.")
         Finally
+            objProc.Dispose()
         End Try
     End Sub
 
@@ -388,6 +389,7 @@ Partial Public Class frmSetup
         Catch ex As Exception
             MsgBox("Error: " & ex.Message & " has occured.")
         Finally
+            objProc.Dispose()
         End Try
         ' Focus moves to chkShowLabels whether or not the log opened.
         chkShowLabels.Focus()
