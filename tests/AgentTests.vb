@@ -98,7 +98,7 @@ Public Class AgentTests
         dlgSetup.txtWInterval.Text = "soon"
         Dim lstShown As List(Of Form) = WhileModal(Sub() dlgSetup.btnOK.PerformClick(), Sub(frmBox) frmBox.Close())
 
-        Assert.Equal(2, lstShown.Count)
+        Assert.Equal(1, lstShown.Count)
         Assert.False(dlgSetup.IsDisposed)
         Assert.Equal(5000, Settings.AgentWriteInterval)
         dlgSetup.Dispose()

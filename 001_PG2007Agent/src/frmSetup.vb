@@ -108,13 +108,12 @@ Public Class frmSetup
             frmMain.bolNetAccess = frmMain.TestConnection()
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
+            ' Shown only after a successful save, not after a failed conversion.
+            MsgBox("Please restart the program for changes to take effect.   ", MsgBoxStyle.Information)
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
             Me.Cursor = Cursors.Default
-            ' This notice runs from Finally, so it appears after a successful save and after a
-            ' failed conversion alike.
-            MsgBox("Please restart the program for changes to take effect.   ", MsgBoxStyle.Information)
         End Try
 
     End Sub
@@ -317,6 +316,7 @@ Public Class frmSetup
         Catch ex As Exception
             MsgBox("Error: " & ex.Message & " has occured.", MsgBoxStyle.Exclamation)
         Finally
+            objGenProcess.Dispose()
         End Try
 
     End Sub
@@ -336,6 +336,7 @@ Public Class frmSetup
         Catch ex As Exception
             MsgBox("Error: " & ex.Message & " has occured.")
         Finally
+            objGenProcess.Dispose()
         End Try
     End Sub
 
