@@ -245,7 +245,7 @@ Partial Public Class frmSetup
         End If
 
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWBColor.Click
+    Private Sub btnWBColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWBColor.Click
         ' Presetting the dialog colour opens it on the current colour and makes a Cancel leave the
         ' box unchanged.
         ColorDialog1.Color = Me.picBcolor.BackColor
@@ -255,19 +255,19 @@ Partial Public Class frmSetup
        Then Me.picBcolor.BackColor = ColorDialog1.Color
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLBColor.Click
+    Private Sub btnLBColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLBColor.Click
         ColorDialog1.Color = Me.picLColor.BackColor
         If ColorDialog1.ShowDialog <> Windows.Forms.DialogResult.None _
        Then Me.picLColor.BackColor = ColorDialog1.Color
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGBcolor.Click
+    Private Sub btnGBcolor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGBcolor.Click
         ColorDialog1.Color = Me.picGBColor.BackColor
         If ColorDialog1.ShowDialog <> Windows.Forms.DialogResult.None _
        Then Me.picGBColor.BackColor = ColorDialog1.Color
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnULColor.Click
+    Private Sub btnULColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnULColor.Click
         ColorDialog1.Color = Me.picUColor.BackColor
         If ColorDialog1.ShowDialog <> Windows.Forms.DialogResult.None _
        Then Me.picUColor.BackColor = ColorDialog1.Color
@@ -395,12 +395,12 @@ Partial Public Class frmSetup
         chkShowLabels.Focus()
     End Sub
 
-    Private Sub TabPage0_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage1.Enter
+    Private Sub TabPage1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage1.Enter
         ' Entering the tab clears any status text left from another tab.
         lblStatus.Text = ""
     End Sub
 
-    Private Sub TabPage1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage5.Enter
+    Private Sub TabPage5_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage5.Enter
         ' Entering the tab clears any status text left from another tab.
         lblStatus.Text = ""
     End Sub
