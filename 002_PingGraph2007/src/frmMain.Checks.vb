@@ -24,7 +24,7 @@ Partial Public Class frmMain
 #Region "Ping server / URL"
 
     'Returns -1 if timeout, -2 if any other error
-    Private Function checkURL(ByVal strLink As String, ByVal RandomIt As Boolean, ByVal lngPDAId As Int16) As Int16
+    Private Function checkURL(ByVal strLink As String, ByVal RandomIt As Boolean, ByVal intSlot As Int16) As Int16
         ' The -1 default stays when the body is not numeric, so a page that does not start with a
         ' number reads as a timeout, not as an error.
         Dim intReturnVal As Int16 = -1
@@ -89,7 +89,7 @@ Partial Public Class frmMain
         Dim reply As PingReply
         ' The result holder is local, since the check threads run this at once. Being a Short, it
         ' holds at most 32767.
-        Dim lngRetValue As Short
+        Dim intReturnVal As Short
 
         Try
 
@@ -108,25 +108,25 @@ Partial Public Class frmMain
                         If RandomIt Then 'Randomvariation 
                             ' RoundtripTime is a Long and is narrowed into the Short holder. A
                             ' value above 32767 throws and is returned as -2.
-                            lngRetValue = reply.RoundtripTime + My.Settings.RandomVariation * CSng(Rnd())
+                            intReturnVal = reply.RoundtripTime + My.Settings.RandomVariation * CSng(Rnd())
                         Else
-                            lngRetValue = reply.RoundtripTime
+                            intReturnVal = reply.RoundtripTime
                         End If
 
 
                     ' Only TimedOut yields -1. Statuses such as DestinationHostUnreachable fall to
                     ' -2.
                     Case IPStatus.TimedOut
-                        lngRetValue = -1
+                        intReturnVal = -1
                     Case Else
-                        lngRetValue = -2
+                        intReturnVal = -2
                 End Select
             Else
 
-                lngRetValue = -2
+                intReturnVal = -2
             End If
         Catch ex As Exception
-            lngRetValue = -2
+            intReturnVal = -2
             Debug.Print(ex.Message)
 
         Finally
@@ -136,7 +136,7 @@ Partial Public Class frmMain
 
         End Try
 
-        Return lngRetValue
+        Return intReturnVal
 
 
     End Function
@@ -254,9 +254,9 @@ Partial Public Class frmMain
     ''' or process is stopped.
     ''' </summary>
     Private Sub Thread1PingIt()
-        Dim lngPing As Integer
+        Dim intLocalPingMS As Integer
 
-        Dim bytLastOK As Integer
+        Dim intLocalSpikeStatus As Integer
         Dim tmpServer, tmpServerType As String
 
         Dim blnRnS As Boolean
@@ -268,7 +268,7 @@ Partial Public Class frmMain
 
             'Use a dummy server to not confuse the listboxes at system error
             tmpServer = strServer1
-            bytLastOK = intPingMS1
+            intLocalSpikeStatus = intPingMS1
 
 
             Try
@@ -278,15 +278,15 @@ Partial Public Class frmMain
 
 
                 If tmpServerType = "HTTP" Then
-                    lngPing = checkURL(tmpServer, blnRnS, 1)
+                    intLocalPingMS = checkURL(tmpServer, blnRnS, 1)
                 ElseIf tmpServerType = "ICMP" Then
-                    lngPing = pingServer(tmpServer, blnRnS)
+                    intLocalPingMS = pingServer(tmpServer, blnRnS)
                 ElseIf tmpServerType = "AGENT" Then
                     ' No request is made here. The value last stored in arrAgentData(1) is taken
                     ' as the result.
-                    lngPing = arrAgentData(1)
+                    intLocalPingMS = arrAgentData(1)
                 Else
-                    lngPing = -3
+                    intLocalPingMS = -3
                 End If
 
                 ' The sleep comes before Finally, so each result is published one TestInterval
@@ -297,18 +297,18 @@ Partial Public Class frmMain
             Catch ex As Exception
                 ' checkURL and pingServer catch their own errors, so this is reached mainly by
                 ' failures in reading settings or arrAgentData.
-                lngPing = -2
+                intLocalPingMS = -2
 
             Finally
 
                 ' Status per result: -1 gives -1 (timeout), 0 or more gives 1 (OK), and -2 or -3
                 ' give 0 (error). For example, 0 ms counts as OK and -3 counts as error.
-                If lngPing = -1 Then
-                    bytLastOK = -1
-                ElseIf lngPing > -1 Then
-                    bytLastOK = 1
+                If intLocalPingMS = -1 Then
+                    intLocalSpikeStatus = -1
+                ElseIf intLocalPingMS > -1 Then
+                    intLocalSpikeStatus = 1
                 Else
-                    bytLastOK = 0
+                    intLocalSpikeStatus = 0
                 End If
 
 
@@ -321,31 +321,31 @@ Partial Public Class frmMain
                         ' arrLastStatus being too small, ends this thread. A fresh array holds 0,
                         ' the error status, so the first OK result after start is logged as a
                         ' change.
-                        If arrLastStatus(1) <> bytLastOK Then
-                            AddToLog(tmpServer, lngPing)
+                        If arrLastStatus(1) <> intLocalSpikeStatus Then
+                            AddToLog(tmpServer, intLocalPingMS)
                         End If
-                        arrLastStatus(1) = bytLastOK
+                        arrLastStatus(1) = intLocalSpikeStatus
                     Else
 
-                        If bytLastOK = -1 Then
+                        If intLocalSpikeStatus = -1 Then
                             ' The test is strictly greater: with LogFailedTimes 3,
                             ' arrFailedTimes(1) must be 4 or more. This loop only reads
                             ' arrFailedTimes(1), never changes it.
                             If arrFailedTimes(1) > My.Settings.LogFailedTimes Then
-                                If arrLastStatus(1) <> bytLastOK Then
-                                    AddToLog(tmpServer, lngPing)
+                                If arrLastStatus(1) <> intLocalSpikeStatus Then
+                                    AddToLog(tmpServer, intLocalPingMS)
                                 End If
                                 ' Below the threshold the previous status is kept. A short run of
                                 ' timeouts followed by recovery therefore leaves no log entry at
                                 ' all.
-                                arrLastStatus(1) = bytLastOK
+                                arrLastStatus(1) = intLocalSpikeStatus
                             End If
                         Else
 
-                            If arrLastStatus(1) <> bytLastOK Then
-                                AddToLog(tmpServer, lngPing)
+                            If arrLastStatus(1) <> intLocalSpikeStatus Then
+                                AddToLog(tmpServer, intLocalPingMS)
                             End If
-                            arrLastStatus(1) = bytLastOK
+                            arrLastStatus(1) = intLocalSpikeStatus
                         End If
 
                     End If
@@ -354,7 +354,7 @@ Partial Public Class frmMain
 
                 ' Written last, after logging, so readers see the new value only once the pass is
                 ' complete.
-                intPingMS1 = lngPing
+                intPingMS1 = intLocalPingMS
             End Try
         End While
 
@@ -364,9 +364,9 @@ Partial Public Class frmMain
     ''' Same steps as Thread1PingIt for slot 2, using RndS2, Server2Type, LogS2 and index 2.
     ''' </summary>
     Private Sub Thread2PingIt()
-        Dim lngPing As Integer
+        Dim intLocalPingMS As Integer
 
-        Dim bytLastOK As Integer
+        Dim intLocalSpikeStatus As Integer
         Dim tmpServer, tmpServerType As String
 
         Dim blnRnS As Boolean
@@ -377,59 +377,59 @@ Partial Public Class frmMain
 
             'Use a dummy server to not confuse the listboxes at system error
             tmpServer = strServer2
-            bytLastOK = intPingMS2
+            intLocalSpikeStatus = intPingMS2
 
             Try
                 tmpServerType = My.Settings.Server2Type
                 If tmpServerType = "HTTP" Then
-                    lngPing = checkURL(tmpServer, blnRnS, 2)
+                    intLocalPingMS = checkURL(tmpServer, blnRnS, 2)
                 ElseIf tmpServerType = "ICMP" Then
-                    lngPing = pingServer(tmpServer, blnRnS)
+                    intLocalPingMS = pingServer(tmpServer, blnRnS)
                 ElseIf tmpServerType = "AGENT" Then
-                    lngPing = arrAgentData(2)
+                    intLocalPingMS = arrAgentData(2)
                 Else
-                    lngPing = -3
+                    intLocalPingMS = -3
                 End If
 
                 Thread.Sleep(My.Settings.TestInterval)
             Catch ex As Exception
-                lngPing = -2
+                intLocalPingMS = -2
 
             Finally
 
                 Debug.Print(My.Settings.Server5Type)
 
-                If lngPing = -1 Then
-                    bytLastOK = -1
-                ElseIf lngPing > -1 Then
-                    bytLastOK = 1
+                If intLocalPingMS = -1 Then
+                    intLocalSpikeStatus = -1
+                ElseIf intLocalPingMS > -1 Then
+                    intLocalSpikeStatus = 1
                 Else
-                    bytLastOK = 0
+                    intLocalSpikeStatus = 0
                 End If
 
 
                 If My.Settings.SaveLog And My.Settings.LogS2 Then
 
                     If My.Settings.LogSpikes Then
-                        If arrLastStatus(2) <> bytLastOK Then
-                            AddToLog(tmpServer, lngPing)
+                        If arrLastStatus(2) <> intLocalSpikeStatus Then
+                            AddToLog(tmpServer, intLocalPingMS)
                         End If
-                        arrLastStatus(2) = bytLastOK
+                        arrLastStatus(2) = intLocalSpikeStatus
                     Else
 
-                        If bytLastOK = -1 Then
+                        If intLocalSpikeStatus = -1 Then
                             If arrFailedTimes(2) > My.Settings.LogFailedTimes Then
-                                If arrLastStatus(2) <> bytLastOK Then
-                                    AddToLog(tmpServer, lngPing)
+                                If arrLastStatus(2) <> intLocalSpikeStatus Then
+                                    AddToLog(tmpServer, intLocalPingMS)
                                 End If
-                                arrLastStatus(2) = bytLastOK
+                                arrLastStatus(2) = intLocalSpikeStatus
                             End If
                         Else
 
-                            If arrLastStatus(2) <> bytLastOK Then
-                                AddToLog(tmpServer, lngPing)
+                            If arrLastStatus(2) <> intLocalSpikeStatus Then
+                                AddToLog(tmpServer, intLocalPingMS)
                             End If
-                            arrLastStatus(2) = bytLastOK
+                            arrLastStatus(2) = intLocalSpikeStatus
                         End If
 
                     End If
@@ -438,7 +438,7 @@ Partial Public Class frmMain
                 End If
                 ' Written last, after logging, so readers see the new value only once the pass is
                 ' complete.
-                intPingMS2 = lngPing
+                intPingMS2 = intLocalPingMS
 
 
             End Try
@@ -451,9 +451,9 @@ Partial Public Class frmMain
     ''' Same steps as Thread1PingIt for slot 3, using RndS3, Server3Type, LogS3 and index 3.
     ''' </summary>
     Private Sub Thread3PingIt()
-        Dim lngPing As Integer
+        Dim intLocalPingMS As Integer
 
-        Dim bytLastOK As Integer
+        Dim intLocalSpikeStatus As Integer
         Dim tmpServer, tmpServerType As String
 
         Dim blnRnS As Boolean
@@ -464,59 +464,59 @@ Partial Public Class frmMain
 
             'Use a dummy server to not confuse the listboxes at system error
             tmpServer = strServer3
-            bytLastOK = intPingMS3
+            intLocalSpikeStatus = intPingMS3
 
             Try
                 tmpServerType = My.Settings.Server3Type
                 If tmpServerType = "HTTP" Then
-                    lngPing = checkURL(tmpServer, blnRnS, 3)
+                    intLocalPingMS = checkURL(tmpServer, blnRnS, 3)
                 ElseIf tmpServerType = "ICMP" Then
-                    lngPing = pingServer(tmpServer, blnRnS)
+                    intLocalPingMS = pingServer(tmpServer, blnRnS)
                 ElseIf tmpServerType = "AGENT" Then
-                    lngPing = arrAgentData(3)
+                    intLocalPingMS = arrAgentData(3)
                 Else
-                    lngPing = -3
+                    intLocalPingMS = -3
                 End If
 
                 Thread.Sleep(My.Settings.TestInterval)
             Catch ex As Exception
-                lngPing = -2
+                intLocalPingMS = -2
 
             Finally
                 ' Runs on every pass whatever the server type, outside any handler. arrAgentData
                 ' must hold index 3 or this thread ends.
                 Debug.Print("==" & CStr(arrAgentData(3)) & "===" & My.Settings.Server3Type)
-                If lngPing = -1 Then
-                    bytLastOK = -1
-                ElseIf lngPing > -1 Then
-                    bytLastOK = 1
+                If intLocalPingMS = -1 Then
+                    intLocalSpikeStatus = -1
+                ElseIf intLocalPingMS > -1 Then
+                    intLocalSpikeStatus = 1
                 Else
-                    bytLastOK = 0
+                    intLocalSpikeStatus = 0
                 End If
 
 
                 If My.Settings.SaveLog And My.Settings.LogS3 Then
 
                     If My.Settings.LogSpikes Then
-                        If arrLastStatus(3) <> bytLastOK Then
-                            AddToLog(tmpServer, lngPing)
+                        If arrLastStatus(3) <> intLocalSpikeStatus Then
+                            AddToLog(tmpServer, intLocalPingMS)
                         End If
-                        arrLastStatus(3) = bytLastOK
+                        arrLastStatus(3) = intLocalSpikeStatus
                     Else
 
-                        If bytLastOK = -1 Then
+                        If intLocalSpikeStatus = -1 Then
                             If arrFailedTimes(3) > My.Settings.LogFailedTimes Then
-                                If arrLastStatus(3) <> bytLastOK Then
-                                    AddToLog(tmpServer, lngPing)
+                                If arrLastStatus(3) <> intLocalSpikeStatus Then
+                                    AddToLog(tmpServer, intLocalPingMS)
                                 End If
-                                arrLastStatus(3) = bytLastOK
+                                arrLastStatus(3) = intLocalSpikeStatus
                             End If
                         Else
 
-                            If arrLastStatus(3) <> bytLastOK Then
-                                AddToLog(tmpServer, lngPing)
+                            If arrLastStatus(3) <> intLocalSpikeStatus Then
+                                AddToLog(tmpServer, intLocalPingMS)
                             End If
-                            arrLastStatus(3) = bytLastOK
+                            arrLastStatus(3) = intLocalSpikeStatus
                         End If
 
                     End If
@@ -524,7 +524,7 @@ Partial Public Class frmMain
 
                 End If
 
-                intPingMS3 = lngPing
+                intPingMS3 = intLocalPingMS
 
 
             End Try
@@ -537,9 +537,9 @@ Partial Public Class frmMain
     ''' Same steps as Thread1PingIt for slot 4, using RndS4, Server4Type, LogS4 and index 4.
     ''' </summary>
     Private Sub Thread4PingIt()
-        Dim lngPing As Integer
+        Dim intLocalPingMS As Integer
 
-        Dim bytLastOK As Integer
+        Dim intLocalSpikeStatus As Integer
         Dim tmpServer, tmpServerType As String
 
         Dim blnRnS As Boolean
@@ -550,61 +550,61 @@ Partial Public Class frmMain
 
             'Use a dummy server to not confuse the listboxes at system error
             tmpServer = strServer4
-            bytLastOK = intPingMS4
+            intLocalSpikeStatus = intPingMS4
 
             Try
                 tmpServerType = My.Settings.Server4Type
                 If tmpServerType = "HTTP" Then
-                    lngPing = checkURL(tmpServer, blnRnS, 4)
+                    intLocalPingMS = checkURL(tmpServer, blnRnS, 4)
                 ElseIf tmpServerType = "ICMP" Then
-                    lngPing = pingServer(tmpServer, blnRnS)
+                    intLocalPingMS = pingServer(tmpServer, blnRnS)
                 ElseIf tmpServerType = "AGENT" Then
-                    lngPing = arrAgentData(4)
+                    intLocalPingMS = arrAgentData(4)
                 Else
-                    lngPing = -3
+                    intLocalPingMS = -3
                 End If
 
                 Thread.Sleep(My.Settings.TestInterval)
             Catch ex As Exception
-                lngPing = -2
+                intLocalPingMS = -2
             Finally
 
-                If lngPing = -1 Then
-                    bytLastOK = -1
-                ElseIf lngPing > -1 Then
-                    bytLastOK = 1
+                If intLocalPingMS = -1 Then
+                    intLocalSpikeStatus = -1
+                ElseIf intLocalPingMS > -1 Then
+                    intLocalSpikeStatus = 1
                 Else
-                    bytLastOK = 0
+                    intLocalSpikeStatus = 0
                 End If
 
                 If My.Settings.SaveLog And My.Settings.LogS4 Then
                     If My.Settings.LogSpikes Then
-                        If arrLastStatus(4) <> bytLastOK Then
-                            AddToLog(tmpServer, lngPing)
+                        If arrLastStatus(4) <> intLocalSpikeStatus Then
+                            AddToLog(tmpServer, intLocalPingMS)
                         End If
-                        arrLastStatus(4) = bytLastOK
+                        arrLastStatus(4) = intLocalSpikeStatus
                     Else
 
-                        If bytLastOK = -1 Then
+                        If intLocalSpikeStatus = -1 Then
                             If arrFailedTimes(4) > My.Settings.LogFailedTimes Then
-                                If arrLastStatus(4) <> bytLastOK Then
-                                    AddToLog(tmpServer, lngPing)
+                                If arrLastStatus(4) <> intLocalSpikeStatus Then
+                                    AddToLog(tmpServer, intLocalPingMS)
                                 End If
-                                arrLastStatus(4) = bytLastOK
+                                arrLastStatus(4) = intLocalSpikeStatus
                             End If
                         Else
 
-                            If arrLastStatus(4) <> bytLastOK Then
-                                AddToLog(tmpServer, lngPing)
+                            If arrLastStatus(4) <> intLocalSpikeStatus Then
+                                AddToLog(tmpServer, intLocalPingMS)
                             End If
-                            arrLastStatus(4) = bytLastOK
+                            arrLastStatus(4) = intLocalSpikeStatus
                         End If
 
                     End If
 
                 End If
 
-                intPingMS4 = lngPing
+                intPingMS4 = intLocalPingMS
 
             End Try
 
@@ -617,9 +617,9 @@ Partial Public Class frmMain
     ''' Same steps as Thread1PingIt for slot 5, using RndS5, Server5Type, LogS5 and index 5.
     ''' </summary>
     Private Sub Thread5PingIt()
-        Dim lngPing As Integer
+        Dim intLocalPingMS As Integer
 
-        Dim bytLastOK As Integer
+        Dim intLocalSpikeStatus As Integer
         Dim tmpServer, tmpServerType As String
 
         Dim blnRnS As Boolean
@@ -630,64 +630,64 @@ Partial Public Class frmMain
 
             'Use a dummy server to not confuse the listboxes at system error
             tmpServer = strServer5
-            bytLastOK = intPingMS5
+            intLocalSpikeStatus = intPingMS5
 
             Try
                 tmpServerType = My.Settings.Server5Type
 
 
                 If tmpServerType = "HTTP" Then
-                    lngPing = checkURL(tmpServer, blnRnS, 5)
+                    intLocalPingMS = checkURL(tmpServer, blnRnS, 5)
                 ElseIf tmpServerType = "ICMP" Then
-                    lngPing = pingServer(tmpServer, blnRnS)
+                    intLocalPingMS = pingServer(tmpServer, blnRnS)
                 ElseIf tmpServerType = "AGENT" Then
-                    lngPing = arrAgentData(5)
+                    intLocalPingMS = arrAgentData(5)
                 Else
-                    lngPing = -3
+                    intLocalPingMS = -3
                 End If
 
                 Thread.Sleep(My.Settings.TestInterval)
             Catch ex As Exception
-                lngPing = -2
+                intLocalPingMS = -2
             Finally
 
-                If lngPing = -1 Then
-                    bytLastOK = -1
-                ElseIf lngPing > -1 Then
-                    bytLastOK = 1
+                If intLocalPingMS = -1 Then
+                    intLocalSpikeStatus = -1
+                ElseIf intLocalPingMS > -1 Then
+                    intLocalSpikeStatus = 1
                 Else
-                    bytLastOK = 0
+                    intLocalSpikeStatus = 0
                 End If
 
                 If My.Settings.SaveLog And My.Settings.LogS5 Then
 
                     If My.Settings.LogSpikes Then
-                        If arrLastStatus(5) <> bytLastOK Then
-                            AddToLog(tmpServer, lngPing)
+                        If arrLastStatus(5) <> intLocalSpikeStatus Then
+                            AddToLog(tmpServer, intLocalPingMS)
                         End If
-                        arrLastStatus(5) = bytLastOK
+                        arrLastStatus(5) = intLocalSpikeStatus
                     Else
 
-                        If bytLastOK = -1 Then
+                        If intLocalSpikeStatus = -1 Then
                             If arrFailedTimes(5) > My.Settings.LogFailedTimes Then
-                                If arrLastStatus(5) <> bytLastOK Then
-                                    AddToLog(tmpServer, lngPing)
+                                If arrLastStatus(5) <> intLocalSpikeStatus Then
+                                    AddToLog(tmpServer, intLocalPingMS)
                                 End If
-                                arrLastStatus(5) = bytLastOK
+                                arrLastStatus(5) = intLocalSpikeStatus
                             End If
                         Else
 
-                            If arrLastStatus(5) <> bytLastOK Then
-                                AddToLog(tmpServer, lngPing)
+                            If arrLastStatus(5) <> intLocalSpikeStatus Then
+                                AddToLog(tmpServer, intLocalPingMS)
                             End If
-                            arrLastStatus(5) = bytLastOK
+                            arrLastStatus(5) = intLocalSpikeStatus
                         End If
 
                     End If
 
                 End If
 
-                intPingMS5 = lngPing
+                intPingMS5 = intLocalPingMS
             End Try
 
         End While
@@ -698,9 +698,9 @@ Partial Public Class frmMain
     ''' Same steps as Thread1PingIt for slot 6, using RndS6, Server6Type, LogS6 and index 6.
     ''' </summary>
     Private Sub Thread6PingIt()
-        Dim lngPing As Integer
+        Dim intLocalPingMS As Integer
 
-        Dim bytLastOK As Integer
+        Dim intLocalSpikeStatus As Integer
         Dim tmpServer, tmpServerType As String
 
         Dim blnRnS As Boolean
@@ -711,65 +711,65 @@ Partial Public Class frmMain
 
             'Use a dummy server to not confuse the listboxes at system error
             tmpServer = strServer6
-            bytLastOK = intPingMS6
+            intLocalSpikeStatus = intPingMS6
 
             Try
                 tmpServerType = My.Settings.Server6Type
 
 
                 If tmpServerType = "HTTP" Then
-                    lngPing = checkURL(tmpServer, blnRnS, 6)
+                    intLocalPingMS = checkURL(tmpServer, blnRnS, 6)
                 ElseIf tmpServerType = "ICMP" Then
-                    lngPing = pingServer(tmpServer, blnRnS)
+                    intLocalPingMS = pingServer(tmpServer, blnRnS)
                 ElseIf tmpServerType = "AGENT" Then
-                    lngPing = arrAgentData(6)
+                    intLocalPingMS = arrAgentData(6)
                 Else
-                    lngPing = -3
+                    intLocalPingMS = -3
                 End If
 
                 Thread.Sleep(My.Settings.TestInterval)
             Catch ex As Exception
-                lngPing = -2
+                intLocalPingMS = -2
             Finally
 
 
-                If lngPing = -1 Then
-                    bytLastOK = -1
-                ElseIf lngPing > -1 Then
-                    bytLastOK = 1
+                If intLocalPingMS = -1 Then
+                    intLocalSpikeStatus = -1
+                ElseIf intLocalPingMS > -1 Then
+                    intLocalSpikeStatus = 1
                 Else
-                    bytLastOK = 0
+                    intLocalSpikeStatus = 0
                 End If
 
                 If My.Settings.SaveLog And My.Settings.LogS6 Then
 
                     If My.Settings.LogSpikes Then
-                        If arrLastStatus(6) <> bytLastOK Then
-                            AddToLog(tmpServer, lngPing)
+                        If arrLastStatus(6) <> intLocalSpikeStatus Then
+                            AddToLog(tmpServer, intLocalPingMS)
                         End If
-                        arrLastStatus(6) = bytLastOK
+                        arrLastStatus(6) = intLocalSpikeStatus
                     Else
 
-                        If bytLastOK = -1 Then
+                        If intLocalSpikeStatus = -1 Then
                             If arrFailedTimes(6) > My.Settings.LogFailedTimes Then
-                                If arrLastStatus(6) <> bytLastOK Then
-                                    AddToLog(tmpServer, lngPing)
+                                If arrLastStatus(6) <> intLocalSpikeStatus Then
+                                    AddToLog(tmpServer, intLocalPingMS)
                                 End If
-                                arrLastStatus(6) = bytLastOK
+                                arrLastStatus(6) = intLocalSpikeStatus
                             End If
                         Else
 
-                            If arrLastStatus(6) <> bytLastOK Then
-                                AddToLog(tmpServer, lngPing)
+                            If arrLastStatus(6) <> intLocalSpikeStatus Then
+                                AddToLog(tmpServer, intLocalPingMS)
                             End If
-                            arrLastStatus(6) = bytLastOK
+                            arrLastStatus(6) = intLocalSpikeStatus
                         End If
 
                     End If
 
                 End If
 
-                intPingMS6 = lngPing
+                intPingMS6 = intLocalPingMS
             End Try
 
         End While
@@ -781,9 +781,9 @@ Partial Public Class frmMain
     ''' Same steps as Thread1PingIt for slot 7, using RndS7, Server7Type, LogS7 and index 7.
     ''' </summary>
     Private Sub Thread7PingIt()
-        Dim lngPing As Integer
+        Dim intLocalPingMS As Integer
 
-        Dim bytLastOK As Integer
+        Dim intLocalSpikeStatus As Integer
         Dim tmpServer, tmpServerType As String
 
         Dim blnRnS As Boolean
@@ -794,68 +794,68 @@ Partial Public Class frmMain
 
             'Use a dummy server to not confuse the listboxes at system error
             tmpServer = strServer7
-            bytLastOK = intPingMS7
+            intLocalSpikeStatus = intPingMS7
 
             Try
                 tmpServerType = My.Settings.Server7Type
 
 
                 If tmpServerType = "HTTP" Then
-                    lngPing = checkURL(tmpServer, blnRnS, 7)
+                    intLocalPingMS = checkURL(tmpServer, blnRnS, 7)
                 ElseIf tmpServerType = "ICMP" Then
-                    lngPing = pingServer(tmpServer, blnRnS)
+                    intLocalPingMS = pingServer(tmpServer, blnRnS)
                 ElseIf tmpServerType = "AGENT" Then
-                    lngPing = arrAgentData(7)
+                    intLocalPingMS = arrAgentData(7)
                 Else
-                    lngPing = -3
+                    intLocalPingMS = -3
                 End If
 
 
                 Thread.Sleep(My.Settings.TestInterval)
             Catch ex As Exception
-                lngPing = -2
+                intLocalPingMS = -2
             Finally
 
-                If lngPing = -1 Then
-                    bytLastOK = -1
-                ElseIf lngPing > -1 Then
-                    bytLastOK = 1
+                If intLocalPingMS = -1 Then
+                    intLocalSpikeStatus = -1
+                ElseIf intLocalPingMS > -1 Then
+                    intLocalSpikeStatus = 1
                 Else
-                    bytLastOK = 0
+                    intLocalSpikeStatus = 0
                 End If
 
 
                 If My.Settings.SaveLog And My.Settings.LogS7 Then
 
                     If My.Settings.LogSpikes Then
-                        If arrLastStatus(7) <> bytLastOK Then
-                            AddToLog(tmpServer, lngPing)
+                        If arrLastStatus(7) <> intLocalSpikeStatus Then
+                            AddToLog(tmpServer, intLocalPingMS)
                         End If
-                        arrLastStatus(7) = bytLastOK
+                        arrLastStatus(7) = intLocalSpikeStatus
                     Else
 
-                        If bytLastOK = -1 Then
+                        If intLocalSpikeStatus = -1 Then
                             ' As in slot 1, the test is strictly greater, and a timeout run below
                             ' the threshold leaves arrLastStatus(7) unchanged.
                             If arrFailedTimes(7) > My.Settings.LogFailedTimes Then
-                                If arrLastStatus(7) <> bytLastOK Then
-                                    AddToLog(tmpServer, lngPing)
+                                If arrLastStatus(7) <> intLocalSpikeStatus Then
+                                    AddToLog(tmpServer, intLocalPingMS)
                                 End If
-                                arrLastStatus(7) = bytLastOK
+                                arrLastStatus(7) = intLocalSpikeStatus
                             End If
                         Else
 
-                            If arrLastStatus(7) <> bytLastOK Then
-                                AddToLog(tmpServer, lngPing)
+                            If arrLastStatus(7) <> intLocalSpikeStatus Then
+                                AddToLog(tmpServer, intLocalPingMS)
                             End If
-                            arrLastStatus(7) = bytLastOK
+                            arrLastStatus(7) = intLocalSpikeStatus
                         End If
 
                     End If
 
                 End If
 
-                intPingMS7 = lngPing
+                intPingMS7 = intLocalPingMS
             End Try
 
         End While
