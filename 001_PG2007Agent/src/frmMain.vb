@@ -53,7 +53,7 @@ Public Class frmMain
         strSource = "Settings File"
         ' A bare file name, with no directory part, lies in the program folder.
         If Trim(Path.GetDirectoryName(My.Settings.InputFile)) = "" Then
-            strSourcePath = Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\" & My.Settings.InputFile
+            strSourcePath = Path.GetDirectoryName(Application.ExecutablePath) & "\" & My.Settings.InputFile
         Else
             strSourcePath = My.Settings.InputFile
         End If

@@ -126,17 +126,12 @@ Public Class frmSetup
 
     Private Sub frmSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer = 0
-        Dim objFonts As Drawing.Text.InstalledFontCollection
-        objFonts = New Drawing.Text.InstalledFontCollection
-        i = 0
         ' Rows are added only when the grid is empty, so loading again never duplicates the twenty
         ' rows that LoadSettings and btnOK_Click index directly.
         If DataGridView1.RowCount < 1 Then
 
             For i = 0 To 19
-                ' With Option Strict Off, "1" + i adds numbers instead of joining strings, so the
-                ' # column reads 1 to 20 (i = 0 gives 1, i = 19 gives 20).
-                DataGridView1.Rows.Add("1" + i)
+                DataGridView1.Rows.Add(1 + i)
                 DataGridView1.Rows(i).Cells(2).Value = ""
                 DataGridView1.Rows(i).Cells(3).Value = "ICMP"
             Next
@@ -303,16 +298,15 @@ Public Class frmSetup
     ''' </summary>
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         Dim objGenProcess As New Process
-        Dim objGenStart As New ProcessStartInfo(System.IO.Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\PingGraph 2007 Agent.pdf")
-        Dim objRetVal As Object
+        Dim objGenStart As New ProcessStartInfo(System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\PingGraph 2007 Agent.pdf")
 
         Try
-            If Not System.IO.File.Exists(System.IO.Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\PingGraph 2007 Agent.pdf") Then
-                MsgBox("Help file not available in the program folder.  " & vbCrLf & "[" & System.IO.Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\PingGraph 2007 Agent.pdf] ")
+            If Not System.IO.File.Exists(System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\PingGraph 2007 Agent.pdf") Then
+                MsgBox("Help file not available in the program folder.  " & vbCrLf & "[" & System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\PingGraph 2007 Agent.pdf] ")
                 Return
             End If
             objGenProcess.StartInfo = objGenStart
-            objRetVal = objGenProcess.Start
+            objGenProcess.Start()
         Catch ex As Exception
             MsgBox("Error: " & ex.Message & " has occured.", MsgBoxStyle.Exclamation)
         Finally
@@ -323,16 +317,15 @@ Public Class frmSetup
 
     Private Sub btnLog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim objGenProcess As New Process
-        Dim objGenStart As New ProcessStartInfo(System.IO.Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\" & My.Settings.AgentFile)
-        Dim objRetVal As Object
+        Dim objGenStart As New ProcessStartInfo(System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\" & My.Settings.AgentFile)
 
         Try
-            If Not System.IO.File.Exists(System.IO.Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\" & My.Settings.AgentFile) Then
-                MsgBox("Log file not available in the program folder.  " & vbCrLf & "[" & System.IO.Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\" & My.Settings.AgentFile & "] ")
+            If Not System.IO.File.Exists(System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\" & My.Settings.AgentFile) Then
+                MsgBox("Log file not available in the program folder.  " & vbCrLf & "[" & System.IO.Path.GetDirectoryName(Application.ExecutablePath) & "\" & My.Settings.AgentFile & "] ")
                 Return
             End If
             objGenProcess.StartInfo = objGenStart
-            objRetVal = objGenProcess.Start
+            objGenProcess.Start()
         Catch ex As Exception
             MsgBox("Error: " & ex.Message & " has occured.")
         Finally

@@ -31,7 +31,6 @@ Partial Public Class frmMain
 
         Dim objWC As New Net.WebClient()
         
-        Dim urlToPing As String = strLink
         'Create a web client
         objWC.Headers.Add("Content-Type", "application/x-www-form-urlencoded")
 
@@ -40,7 +39,7 @@ Partial Public Class frmMain
         Dim strPingResult = ""
         Try
             'Synchronously send the request
-            bytCheckURLdata = objWC.DownloadData(urlToPing)
+            bytCheckURLdata = objWC.DownloadData(strLink)
 
             'Get the string from the byte array
             strPingResult = Encoding.ASCII.GetString(bytCheckURLdata)
@@ -60,7 +59,7 @@ Partial Public Class frmMain
                     If RandomIt Then
                         ' The sum is a Single rounded back into Int16. With RandomVariation 20 and
                         ' a reply of 150, the result lies between 150 and 170.
-                        intReturnVal = intReturnVal + My.Settings.RandomVariation * CSng(Rnd())
+                        intReturnVal = intReturnVal + My.Settings.RandomVariation * Rnd()
                     End If
                 Else
                     'If the reply time was <= 0 then flag timeout
@@ -108,7 +107,7 @@ Partial Public Class frmMain
                         If RandomIt Then 'Randomvariation 
                             ' RoundtripTime is a Long and is narrowed into the Short holder. A
                             ' value above 32767 throws and is returned as -2.
-                            intReturnVal = reply.RoundtripTime + My.Settings.RandomVariation * CSng(Rnd())
+                            intReturnVal = reply.RoundtripTime + My.Settings.RandomVariation * Rnd()
                         Else
                             intReturnVal = reply.RoundtripTime
                         End If
@@ -485,7 +484,7 @@ Partial Public Class frmMain
             Finally
                 ' Runs on every pass whatever the server type, outside any handler. arrAgentData
                 ' must hold index 3 or this thread ends.
-                Debug.Print("==" & CStr(arrAgentData(3)) & "===" & My.Settings.Server3Type)
+                Debug.Print("==" & arrAgentData(3) & "===" & My.Settings.Server3Type)
                 If intLocalPingMS = -1 Then
                     intLocalSpikeStatus = -1
                 ElseIf intLocalPingMS > -1 Then

@@ -138,7 +138,7 @@ Partial Public Class frmMain
             ' A bare file name, with no directory part, is resolved against the executable's
             ' folder.
             If Trim(Path.GetDirectoryName(My.Settings.InputFile)) = "" Then
-                strSourcePath = Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\" & My.Settings.InputFile
+                strSourcePath = Path.GetDirectoryName(Application.ExecutablePath) & "\" & My.Settings.InputFile
             Else
                 strSourcePath = My.Settings.InputFile
             End If
@@ -341,7 +341,7 @@ Partial Public Class frmMain
             ' This resolves the path the same way as the input file: a bare name goes into the
             ' executable's folder.
             If Trim(Path.GetDirectoryName(My.Settings.LogFile)) = "" Then
-                strSourcePath = Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\" & My.Settings.LogFile
+                strSourcePath = Path.GetDirectoryName(Application.ExecutablePath) & "\" & My.Settings.LogFile
             Else
                 strSourcePath = My.Settings.LogFile
             End If
@@ -374,7 +374,7 @@ Partial Public Class frmMain
         Dim X As Integer = 0
         Dim strAgentFile As String
         If Trim(Path.GetDirectoryName(My.Settings.AgentFile)) = "" Then
-            strAgentFile = Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\" & My.Settings.AgentFile
+            strAgentFile = Path.GetDirectoryName(Application.ExecutablePath) & "\" & My.Settings.AgentFile
         Else
             strAgentFile = My.Settings.AgentFile
         End If

@@ -332,23 +332,22 @@ Partial Public Class frmSetup
 
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         Dim objProc As New Process()
-        Dim ER As Object
-        Dim objProcessInfo As New System.Diagnostics.ProcessStartInfo(Path.GetDirectoryName(Application.ExecutablePath.ToString) _
+        Dim objProcessInfo As New System.Diagnostics.ProcessStartInfo(Path.GetDirectoryName(Application.ExecutablePath) _
         & "\PingGraph MultiMonitor 2007.pdf")
 
         Try
 
             ' Checking for the file first shows the path the program expected instead of a bare
             ' exception from Start.
-            If IO.File.Exists(Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\PingGraph MultiMonitor 2007.pdf") = False Then
+            If IO.File.Exists(Path.GetDirectoryName(Application.ExecutablePath) & "\PingGraph MultiMonitor 2007.pdf") = False Then
                 MsgBox("Help file not available in the program folder.  " & ControlChars.NewLine _
-                       & "[" & Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\PingGraph MultiMonitor 2007.pdf] ")
+                       & "[" & Path.GetDirectoryName(Application.ExecutablePath) & "\PingGraph MultiMonitor 2007.pdf] ")
                 Exit Sub
             End If
             objProc.StartInfo = objProcessInfo
             ' Start hands the file to the shell, so the program associated with .pdf opens it. A
             ' missing association or another launch failure ends in the Catch below.
-            ER = objProc.Start()
+            objProc.Start()
         Catch ex As Exception
             MsgBox("Error: " & ex.Message & " has occured.")
         Finally
@@ -368,24 +367,23 @@ Partial Public Class frmSetup
 
     Private Sub btnLog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLog.Click
         Dim objProc As New Process()
-        Dim ER As Object
-        Dim objProcessInfo As New System.Diagnostics.ProcessStartInfo(Path.GetDirectoryName(Application.ExecutablePath.ToString) _
+        Dim objProcessInfo As New System.Diagnostics.ProcessStartInfo(Path.GetDirectoryName(Application.ExecutablePath) _
         & "\" & My.Settings.LogFile)
 
         Try
 
             ' The log file is always looked up in the program folder, with the LogFile setting
             ' appended after a backslash.
-            If IO.File.Exists(Path.GetDirectoryName(Application.ExecutablePath.ToString) & "\" & My.Settings.LogFile) = False Then
+            If IO.File.Exists(Path.GetDirectoryName(Application.ExecutablePath) & "\" & My.Settings.LogFile) = False Then
                 MsgBox("Log file not available in the program folder.  " & ControlChars.NewLine _
-                       & "[" & Path.GetDirectoryName(Application.ExecutablePath.ToString) _
+                       & "[" & Path.GetDirectoryName(Application.ExecutablePath) _
                        & "\" & My.Settings.LogFile & "] ")
                 Exit Sub
             End If
             objProc.StartInfo = objProcessInfo
             ' The shell opens the log with whatever program is associated with its extension. A
             ' launch failure is reported by the Catch below.
-            ER = objProc.Start()
+            objProc.Start()
         Catch ex As Exception
             MsgBox("Error: " & ex.Message & " has occured.")
         Finally
@@ -419,7 +417,7 @@ Partial Public Class frmSetup
         ' configured.
         dlgOpen.FileName = txtAgentFile.Text
         dlgOpen.Title = "Locate PGMM Agent File"
-        dlgOpen.InitialDirectory = Path.GetDirectoryName(Application.ExecutablePath.ToString)
+        dlgOpen.InitialDirectory = Path.GetDirectoryName(Application.ExecutablePath)
         dlgOpen.Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
         ' RestoreDirectory puts the process's current directory back after browsing, so relative
         ' file names used elsewhere still resolve from the same place.
@@ -430,7 +428,7 @@ Partial Public Class frmSetup
             ' relative to that folder. Any other folder keeps the full path. The string comparison
             ' is case-sensitive, so a folder that differs only in letter case still stores the
             ' full path.
-            If Path.GetDirectoryName(dlgOpen.FileName) = Path.GetDirectoryName(Application.ExecutablePath.ToString) Then
+            If Path.GetDirectoryName(dlgOpen.FileName) = Path.GetDirectoryName(Application.ExecutablePath) Then
                 txtAgentFile.Text = Path.GetFileName(dlgOpen.FileName)
             Else
                 txtAgentFile.Text = dlgOpen.FileName
@@ -447,14 +445,14 @@ Partial Public Class frmSetup
         Dim dlgOpen As New OpenFileDialog
         dlgOpen.FileName = txtInputFile.Text
         dlgOpen.Title = "Locate Monitor (Sensor) File"
-        dlgOpen.InitialDirectory = Path.GetDirectoryName(Application.ExecutablePath.ToString)
+        dlgOpen.InitialDirectory = Path.GetDirectoryName(Application.ExecutablePath)
         dlgOpen.Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
         ' RestoreDirectory keeps the current directory unchanged after the dialog closes.
         dlgOpen.RestoreDirectory = True
         If dlgOpen.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
             ' A sensor file chosen from the program folder is stored as a bare name, and any other
             ' location as a full path. The comparison is case-sensitive, as for the agent file.
-            If Path.GetDirectoryName(dlgOpen.FileName) = Path.GetDirectoryName(Application.ExecutablePath.ToString) Then
+            If Path.GetDirectoryName(dlgOpen.FileName) = Path.GetDirectoryName(Application.ExecutablePath) Then
                 txtInputFile.Text = Path.GetFileName(dlgOpen.FileName)
             Else
                 txtInputFile.Text = dlgOpen.FileName

@@ -11,7 +11,7 @@ Partial Public Class frmSetup
 
         openfile.FileName = txtLogFile.Text
         openfile.Title = "Locate Failures Log File"
-        openfile.InitialDirectory = IO.Path.GetDirectoryName(Application.ExecutablePath.ToString)
+        openfile.InitialDirectory = IO.Path.GetDirectoryName(Application.ExecutablePath)
         openfile.Filter = "Log files (*.log)|*.log|Text files (*.txt)|*.txt|All files (*.*)|*.*"
         ' Puts the process current directory back after the dialog closes.
         openfile.RestoreDirectory = True
@@ -22,7 +22,7 @@ Partial Public Class frmSetup
         If res = Windows.Forms.DialogResult.OK Then
             ' A file directly beside the executable is stored as its bare name; one in any other
             ' folder, subfolders included, keeps its full path.
-            If Path.GetDirectoryName(openfile.FileName) = Path.GetDirectoryName(Application.ExecutablePath.ToString) Then
+            If Path.GetDirectoryName(openfile.FileName) = Path.GetDirectoryName(Application.ExecutablePath) Then
                 txtLogFile.Text = Path.GetFileName(openfile.FileName)
             Else
                 txtLogFile.Text = openfile.FileName

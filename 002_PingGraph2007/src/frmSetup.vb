@@ -210,26 +210,24 @@ Partial Public Class frmSetup
     ''' LLFont.
     ''' </summary>
     Private Sub frmSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim intFonts As Integer = 0
+        Dim intRow As Integer
         Dim installedFonts As InstalledFontCollection = New InstalledFontCollection
         For Each family As FontFamily In installedFonts.Families
             cboFonts.Items.Add(family.Name)
         Next
-        ' The counter is reset here because it is reused below as the row index.
-        intFonts = 0
 
 
         ' Rows are created only when the grid is empty. Exactly twenty are added, matching the
         ' twenty rows btnOK reads. Each row defaults to a blank label, ICMP type, and logging and
         ' randomization off.
         If DataGridView1.RowCount < 1 Then
-            For intFonts = 0 To 19
-                DataGridView1.Rows.Add("1" + intFonts)
+            For intRow = 0 To 19
+                DataGridView1.Rows.Add(1 + intRow)
 
-                DataGridView1.Rows(intFonts).Cells(2).Value = ""
-                DataGridView1.Rows(intFonts).Cells(3).Value = "ICMP"
-                DataGridView1.Rows(intFonts).Cells(4).Value = False
-                DataGridView1.Rows(intFonts).Cells(5).Value = False
+                DataGridView1.Rows(intRow).Cells(2).Value = ""
+                DataGridView1.Rows(intRow).Cells(3).Value = "ICMP"
+                DataGridView1.Rows(intRow).Cells(4).Value = False
+                DataGridView1.Rows(intRow).Cells(5).Value = False
 
             Next
         End If
