@@ -190,7 +190,8 @@ Partial Public Class frmMain
             Case IPStatus.DestinationProtocolUnreachable
                 Return "Destination Protocol Unreachable"
 
-            Case IPStatus.DestinationProtocolUnreachable
+            ' The same value as DestinationProtocolUnreachable, so the case above answers it first.
+            Case IPStatus.DestinationProhibited
                 Return "Dest Prohibited"
 
             Case IPStatus.DestinationPortUnreachable
