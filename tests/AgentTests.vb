@@ -65,6 +65,7 @@ Public Class AgentTests
     Public Sub SaveStoresTheSettingsAndReloadsTheMainForm()
         Dim dlgSetup As New frmSetup
         dlgSetup.Show()
+        Assert.Equal(20, dlgSetup.DataGridView1.Rows.Count)
         dlgSetup.txtPingInterval.Text = "750"
         dlgSetup.DataGridView1.Rows(0).Cells(2).Value = "Saved label"
         Dim lstShown As List(Of Form) = WhileModal(Sub() dlgSetup.btnOK.PerformClick(), Sub(frmBox) frmBox.Close())

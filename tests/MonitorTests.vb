@@ -123,6 +123,7 @@ Public Class MonitorTests
 
         Dim dlgSetup As New frmSetup
         dlgSetup.Show()
+        Assert.Equal(20, dlgSetup.DataGridView1.Rows.Count)
         dlgSetup.DataGridView1.Rows(0).Cells(1).Value = Pages.Url & "300"
         dlgSetup.btnOK.PerformClick()
 

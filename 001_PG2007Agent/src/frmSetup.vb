@@ -131,7 +131,9 @@ Public Class frmSetup
         If DataGridView1.RowCount < 1 Then
 
             For i = 0 To 19
-                DataGridView1.Rows.Add(1 + i)
+                ' With Option Strict Off, "1" + i adds numbers instead of joining strings, so the
+                ' # column reads 1 to 20 (i = 0 gives 1, i = 19 gives 20).
+                DataGridView1.Rows.Add("1" + i)
                 DataGridView1.Rows(i).Cells(2).Value = ""
                 DataGridView1.Rows(i).Cells(3).Value = "ICMP"
             Next

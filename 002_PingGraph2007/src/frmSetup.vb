@@ -222,7 +222,7 @@ Partial Public Class frmSetup
         ' randomization off.
         If DataGridView1.RowCount < 1 Then
             For intRow = 0 To 19
-                DataGridView1.Rows.Add(1 + intRow)
+                DataGridView1.Rows.Add("1" + intRow)
 
                 DataGridView1.Rows(intRow).Cells(2).Value = ""
                 DataGridView1.Rows(intRow).Cells(3).Value = "ICMP"
